@@ -1,0 +1,52 @@
+Partial Class Damage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtAtk As System.Windows.Forms.TextBox
+    Friend WithEvents txtElmnt As System.Windows.Forms.TextBox
+    Friend WithEvents rdRKhezu As System.Windows.Forms.RadioButton
+    Friend WithEvents rdPles As System.Windows.Forms.RadioButton
+    Friend WithEvents rdGaruga As System.Windows.Forms.RadioButton
+    Friend WithEvents rdCeph As System.Windows.Forms.RadioButton
+    Friend WithEvents rdConga As System.Windows.Forms.RadioButton
+    Friend WithEvents rdKhezu As System.Windows.Forms.RadioButton
+    Friend WithEvents rdGypc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdKutku As System.Windows.Forms.RadioButton
+    Friend WithEvents rdDai As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBlang As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBas As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBConga As System.Windows.Forms.RadioButton
+    Friend WithEvents rdGrav As System.Windows.Forms.RadioButton
+    Friend WithEvents rdAlos As System.Windows.Forms.RadioButton
+    Friend WithEvents rdLos As System.Windows.Forms.RadioButton
+    Friend WithEvents rdKirin As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBGrav As System.Windows.Forms.RadioButton
+    Friend WithEvents rdGDai As System.Windows.Forms.RadioButton
+    Friend WithEvents rdGIan As System.Windows.Forms.RadioButton
+    Friend WithEvents rdPIan As System.Windows.Forms.RadioButton
+    Friend WithEvents rdIan As System.Windows.Forms.RadioButton
+    Friend WithEvents rdSLos As System.Windows.Forms.RadioButton
+    Friend WithEvents rdDia As System.Windows.Forms.RadioButton
+    Friend WithEvents rdMonblos As System.Windows.Forms.RadioButton
+    Friend WithEvents rdShogun As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBShogun As System.Windows.Forms.RadioButton
+    Friend WithEvents rdRaj As System.Windows.Forms.RadioButton
+    Friend WithEvents rdFLun As System.Windows.Forms.RadioButton
+    Friend WithEvents rdLun As System.Windows.Forms.RadioButton
+    Friend WithEvents rdVCham As System.Windows.Forms.RadioButton
+    Friend WithEvents rdRKush As System.Windows.Forms.RadioButton
+    Friend WithEvents rdRWKush As System.Windows.Forms.RadioButton
+    Friend WithEvents rdTeo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdLao As System.Windows.Forms.RadioButton
+    Friend WithEvents rdShen As System.Windows.Forms.RadioButton
+    Friend WithEvents rdACFata As System.Windows.Forms.RadioButton
+    Friend WithEvents rdCFata As System.Windows.Forms.RadioButton
+    Friend WithEvents rdFata As System.Windows.Forms.RadioButton
+    Friend WithEvents rdAka As System.Windows.Forms.RadioButton
+    Friend WithEvents rdAAka As System.Windows.Forms.RadioButton
+    Friend WithEvents rdICham As System.Windows.Forms.RadioButton
+    Friend WithEvents rdKush As System.Windows.Forms.RadioButton
+    Friend WithEvents rdWKush As System.Windows.Forms.RadioButton
+    Friend WithEvents rdTig As System.Windows.Forms.RadioButton
+End Class
