@@ -24,7 +24,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' ShowDialog keeps the main form blocked until the preferences window closes.
     ''' </summary>
-    Private Sub mnuOptionsPref_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuOptionsPref_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptionsPref.Click
         Dim newPrefForm As New frmPref()
         newPrefForm.ShowDialog()
 

@@ -89,6 +89,8 @@ Partial Public Class frmMain
         Me.trkSunderingchance2 = New System.Windows.Forms.TrackBar()
         Me.lblSund2 = New System.Windows.Forms.Label()
         Me.mnuMain = New System.Windows.Forms.MainMenu()
+        Me.mnuOptions = New System.Windows.Forms.MenuItem()
+        Me.mnuOptionsPref = New System.Windows.Forms.MenuItem()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.tabControl.SuspendLayout()
@@ -1003,6 +1005,18 @@ Partial Public Class frmMain
         '
         'mnuMain
         '
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions})
+        '
+        'mnuOptions
+        '
+        Me.mnuOptions.Index = 0
+        Me.mnuOptions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptionsPref})
+        Me.mnuOptions.Text = "Options"
+        '
+        'mnuOptionsPref
+        '
+        Me.mnuOptionsPref.Index = 0
+        Me.mnuOptionsPref.Text = "Preferences"
         '
         'Label2
         '

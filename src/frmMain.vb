@@ -73,6 +73,8 @@ Partial Public Class frmMain
     ''' MainMenu is shown through the form's Menu property, not through the Controls collection.
     ''' </summary>
     Friend WithEvents mnuMain As System.Windows.Forms.MainMenu
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptionsPref As System.Windows.Forms.MenuItem
     Friend WithEvents tabDPS As System.Windows.Forms.TabPage
     Friend WithEvents cboWeapon2 As System.Windows.Forms.ComboBox
     Friend WithEvents lblModifiers As System.Windows.Forms.Label
