@@ -47,22 +47,23 @@ Partial Public Class frmMain
         ' Interval is read as raw text, without Fix. Its range is checked only after the IsNumeric
         ' test.
         interval = txtInterval.Text
-        'Imports all the variables then Fixes non-integer numbers
-        weapatt = Fix(txtWeapatt3.Text)
+        'Imports all the variables then Fixes non-integer numbers; other text is kept so the IsNumeric test below rejects it
+        weapatt = If(IsNumeric(txtWeapatt3.Text), Fix(txtWeapatt3.Text), txtWeapatt3.Text)
         ' Fix truncates toward zero, so 3.9 becomes 3 and -2.7 becomes -2.
-        armor = Fix(txtArmor3.Text)
-        modifier = Fix(txtModifiers3.Text)
-        sundering = Fix(txtSundering3.Text)
-        sundering2 = Fix(txtSunderingchance.Text)
+        armor = If(IsNumeric(txtArmor3.Text), Fix(txtArmor3.Text), txtArmor3.Text)
+        modifier = If(IsNumeric(txtModifiers3.Text), Fix(txtModifiers3.Text), txtModifiers3.Text)
+        sundering = If(IsNumeric(txtSundering3.Text), Fix(txtSundering3.Text), txtSundering3.Text)
+        sundering2 = If(IsNumeric(txtSunderingchance.Text), Fix(txtSunderingchance.Text), txtSunderingchance.Text)
         'sunderingchance is the var for the trkbar.
         sunderingchance = trkSunderingchance.Value
-        'critrate grows by 0.0137 per weapatt from a base of 0.01.
-        critrate = (0.0137 * weapatt) + 0.01
 
         ' A missing weapon has already shown its own message, so weaperr also suppresses the
         ' "valid numbers" box in the Else.
         If weaperr = False And IsNumeric(weapatt) And IsNumeric(modifier) And IsNumeric(sundering) _
         And IsNumeric(armor) And IsNumeric(sundering2) And IsNumeric(interval) Then
+            ' Computed only after the IsNumeric test, so non-numeric text never reaches it.
+            'critrate grows by 0.0137 per weapatt from a base of 0.01.
+            critrate = (0.0137 * weapatt) + 0.01
 
             'Sets the armor and weapatt to 0 if they happen to go below that.
             If armor < 0 Then
@@ -201,19 +202,20 @@ Partial Public Class frmMain
         End If
 
         interval = txtInterval2.Text
-        'Imports all the variables then Fixes non-integer numbers
-        weapatt = Fix(txtWeapatt4.Text)
-        armor = Fix(txtArmor4.Text)
-        modifier = Fix(txtModifiers4.Text)
-        sundering = Fix(txtSundering4.Text)
-        sundering2 = Fix(txtSunderingchance2.Text)
+        'Imports all the variables then Fixes non-integer numbers; other text is kept so the IsNumeric test below rejects it
+        weapatt = If(IsNumeric(txtWeapatt4.Text), Fix(txtWeapatt4.Text), txtWeapatt4.Text)
+        armor = If(IsNumeric(txtArmor4.Text), Fix(txtArmor4.Text), txtArmor4.Text)
+        modifier = If(IsNumeric(txtModifiers4.Text), Fix(txtModifiers4.Text), txtModifiers4.Text)
+        sundering = If(IsNumeric(txtSundering4.Text), Fix(txtSundering4.Text), txtSundering4.Text)
+        sundering2 = If(IsNumeric(txtSunderingchance2.Text), Fix(txtSunderingchance2.Text), txtSunderingchance2.Text)
         'sunderingchance is the var for the trkbar.
         sunderingchance = trkSunderingchance2.Value
-        'critrate grows by 0.0137 per weapatt from a base of 0.01.
-        critrate = (0.0137 * weapatt) + 0.01
 
         If weaperr = False And IsNumeric(weapatt) And IsNumeric(modifier) And IsNumeric(sundering) _
         And IsNumeric(armor) And IsNumeric(sundering2) And IsNumeric(interval) Then
+            ' Computed only after the IsNumeric test, so non-numeric text never reaches it.
+            'critrate grows by 0.0137 per weapatt from a base of 0.01.
+            critrate = (0.0137 * weapatt) + 0.01
 
             'Sets the armor and weapatt to 0 if they happen to go below that.
             If armor < 0 Then
