@@ -67,13 +67,13 @@ Module Calc
             x = Math.Round(swings * (sunderingchance / 100), 0)
             y = Math.Round(critswings * (sunderingchance / 100), 0)
 
-            swings = Math.Round(swings - (swings * (sunderingchance / 100)), 0)
-            critswings = Math.Round(critswings - (critswings * (sunderingchance / 100)), 0)
+            swings = swings - x
+            critswings = critswings - y
         End If
 
 
-        ' average and critdmg still hold their earlier values here, because they are recomputed
-        ' further down.
+        ' average and critdmg hold the caller's values for unsundered armour here. They are
+        ' recomputed further down for the sundered swings.
         dmg = Fix(swings * average) 'Base Damage per swing
         critdamage = critswings * critdmg 'Critical Damage Per swing
 
@@ -85,13 +85,13 @@ Module Calc
         If weapatt <= 12 Then 'Melee
             lowend = Calculation1(base(0), weapatt, modifier, armorrating, armor)
             highend = Calculation1(base(1), weapatt, modifier, armorrating, armor)
-            critdmg = Math.Round(Calculation1(critdmg, weapatt, modifier, armorrating, armor), 2)
+            critdmg = Math.Round(Calculation1(base(1) * Math.Sqrt(2), weapatt, modifier, armorrating, armor), 2)
         Else 'Ranged includes Staffs
             lowend = Calculation2(base(0), weapatt, modifier, armorrating, armor)
             highend = Calculation2(base(1), weapatt, modifier, armorrating, armor)
-            critdmg = Math.Round(Calculation2(critdmg, weapatt, modifier, armorrating, armor), 2)
+            critdmg = Math.Round(Calculation2(base(1) * Math.Sqrt(2), weapatt, modifier, armorrating, armor), 2)
         End If
-        average = Math.Round((lowend + highend) / 2, 2) 'Damage Average
+        average = Math.Round((lowend + highend) / 2 + vamp, 2) 'Damage Average
         sunderdmg += (x * average)
         sundercritdmg += (y * critdmg)
 

@@ -4,6 +4,10 @@ Partial Public Class Damage
   Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
     ' Clearing first means each click shows only the current results.
     lstDmg.Items.Clear()
+    If Not IsNumeric(txtAtk.Text) Or Not IsNumeric(txtElmnt.Text) Then
+      MessageBox.Show("Please enter valid numbers", "Invalid Input", MessageBoxButtons.OK, MessageBoxIcon.Information)
+      Exit Sub
+    End If
     'This 'click' event will calculate the damage dealth to the monster.
     If rdPos.Checked = True Then
       CRIT = 1.25
@@ -131,7 +135,7 @@ Partial Public Class Damage
     End If
     ' Element uses its own sharpness table and the same defence factor as raw. Example: 300
     ' element at green with 0 defence gives 300 * 1.0 / 1000 * 1.0 = 0.3 before the element
-    ' multiplier. CDbl throws on empty or non-numeric text.
+    ' multiplier. Empty or non-numeric text was turned away at the top.
     ELEMENT = CDbl(txtElmnt.Text) * ESHARP / 1000 * DEFENSE
     'there are more Element sharpness than Attack Sharpness 
     If cbElm.Checked = True Then

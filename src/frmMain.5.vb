@@ -27,7 +27,7 @@ Partial Public Class frmMain
     Private Sub mnuOptionsPref_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptionsPref.Click
         Dim newPrefForm As New frmPref()
         newPrefForm.ShowDialog()
-
+        newPrefForm.Dispose()
     End Sub
     ''' <summary>
     ''' The two sliders mirror each other. The echo stops because setting a TrackBar to its current

@@ -86,6 +86,14 @@ Public Class DamageTests
     End Sub
 
     <Test>
+    Public Sub Calculate_EmptyElementBox_ShowsMessageAndNoList()
+        form.txtElmnt.Text = ""
+        Dim shown = CloseModals(Sub() Calculate())
+        Assert.That(shown.Select(Function(f) f.Text), [Is].EqualTo({"Invalid Input"}))
+        Assert.That(form.lstDmg.Items, [Is].Empty)
+    End Sub
+
+    <Test>
     Public Sub PickingAMonsterShowsOnlyItsBodyParts()
         Dim parts = {form.rdHead, form.rdNeck, form.rdTail, form.rdBack, form.rdStomach, form.rdBStomach, form.rdWing, form.rdFoot, form.rdBody, form.rdNail, form.rdShell, form.rdBNail, form.rdArm, form.rdFFoot, form.rdFace, form.rdChest, form.rdShoulder, form.rdWeakpoint, form.rdFootjoint}
         form.rdKirin.Checked = True

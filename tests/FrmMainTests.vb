@@ -95,6 +95,15 @@ Public Class FrmMainTests
         Dim factor = 2 ^ (12 / 40)
         Dim total = Fix(559 * 18.5) + 117 * 31.11 + 62 * Math.Round(18.5 * factor, 2) + 13 * Math.Round(31.11 * factor, 2)
         Assert.That(form.txtDPS.Text, [Is].EqualTo(CStr(Math.Round(total / 1000, 2))))
+
+        ' Armour 20 (factor 2) sundered to 16, with Vampiric +3: the sundered swings scale the
+        ' weapon's own crit once and keep the +3, as the normal swings do.
+        form.txtArmor.Text = "20"
+        form.chkVamp2.Checked = True
+        form.btnCalculate3.PerformClick()
+        factor = 2 ^ (44 / 40)
+        total = Fix(559 * 40) + 117 * 62.23 + 62 * Math.Round(18.5 * factor + 3, 2) + 13 * Math.Round(22 * Math.Sqrt(2) * factor, 2)
+        Assert.That(form.txtDPS.Text, [Is].EqualTo(CStr(Math.Round(total / 1000, 2))))
     End Sub
 
     <Test>
