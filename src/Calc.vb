@@ -48,7 +48,7 @@ Module Calc
     ''' Names not listed leave vamp at whatever it held before.
     ''' </summary>
     Public Function Vampiric(ByVal weapon) 'Vampiric value
-        If weapon = "Axe" Or weapon = "Sword" Or weapon = "Daggers" Or weapon = "Daggers" Or weapon = "Spear" Then
+        If weapon = "Axe" Or weapon = "Sword" Or weapon = "Daggers" Or weapon = "Spear" Then
             vamp = 3
         ElseIf weapon = "Hammer" Or weapon = "Scythe" Then
             vamp = 5
@@ -100,8 +100,7 @@ Module Calc
         Return DPS
     End Function
     Public Function TRUDPSCalc(ByVal swingrate, ByVal critdmg) 'Function for DPS
-        Dim swings, critswing, empty, x, y, dmg, random, i As Object
-        Dim machine As New calcs
+        Dim swings, critswing, dmg, random, i As Object
         swings = Fix(interval / swingrate) 'Number of swings per 1 second rounded down to whole number
         ' base and critdmg are module fields, so the vamp bonus stays added after this call.
         base(0) += vamp
@@ -116,8 +115,7 @@ Module Calc
             random = Fix(Rnd() * 100 + 1)
             ' When sundering2 is 0, armorrating keeps its previous value.
             If sundering2 <> 0 And random <= sunderingchance Then
-                empty = sundering + sundering2
-                armorrating = armor * (1 - (empty / 100)) 'Adjusts armor for sunder
+                armorrating = armor * (1 - ((sundering + sundering2) / 100)) 'Adjusts armor for sunder
             ElseIf sundering2 <> 0 And random > sunderingchance Then
                 armorrating = armor * (1 - (sundering / 100)) 'Adjusts armor for sunder
             End If
